@@ -40,8 +40,8 @@ Public Class Form1
             Dim subtractString As String = subtractAnswer.ToString()
             AnswerLbl.Text = subtractString
         ElseIf DivideRb.Checked = True Then
-            ' The numerator is tested first, so 0 ÷ 0 shows 0 instead of the divide-by-zero error.
-            If textBox1 = 0 Then
+            ' Zero divided by any other number is 0; 0 ÷ 0 falls through to the divide-by-zero error.
+            If textBox1 = 0 AndAlso textBox2 <> 0 Then
                 Dim divideAnswer As Decimal
                 Dim divideString As String = divideAnswer.ToString()
                 AnswerLbl.Text = divideString
@@ -49,20 +49,33 @@ Public Class Form1
                 MessageBox.Show("Error:Cannot divide by 0")
                 Return
             Else
-                Dim divideAnswer As Decimal = textBox1 / textBox2
-                Dim divideString As String = divideAnswer.ToString()
-                AnswerLbl.Text = divideString
+                Try
+                    Dim divideAnswer As Decimal = textBox1 / textBox2
+                    Dim divideString As String = divideAnswer.ToString()
+                    AnswerLbl.Text = divideString
+                Catch ex As OverflowException
+                    MessageBox.Show("Error:Answer is out of range")
+                End Try
             End If
         ElseIf MultiplyRb.Checked = True Then
-            Dim multiplyAnswer As Decimal = textBox1 * textBox2
-            Dim multiplyString As String = multiplyAnswer.ToString()
-            AnswerLbl.Text = multiplyString
+            Try
+                Dim multiplyAnswer As Decimal = textBox1 * textBox2
+                Dim multiplyString As String = multiplyAnswer.ToString()
+                AnswerLbl.Text = multiplyString
+            Catch ex As OverflowException
+                MessageBox.Show("Error:Answer is out of range")
+            End Try
         ElseIf ExponentRb.Checked Then
             ' A result outside Decimal's range of about ±7.9e28, or a NaN (e.g. a negative base
-            ' with a fractional power), raises OverflowException on the conversion to Decimal.
-            Dim exponentAnswer As Decimal = Math.Pow(textBox1, textBox2)
-            Dim exponentString As String = exponentAnswer.ToString()
-            AnswerLbl.Text = exponentString
+            ' with a fractional power), raises OverflowException on the conversion to Decimal, which
+            ' is reported as out of range.
+            Try
+                Dim exponentAnswer As Decimal = Math.Pow(textBox1, textBox2)
+                Dim exponentString As String = exponentAnswer.ToString()
+                AnswerLbl.Text = exponentString
+            Catch ex As OverflowException
+                MessageBox.Show("Error:Answer is out of range")
+            End Try
         ElseIf ModulusRb.Checked = True Then
             ' Double Mod 0 gives NaN, which cannot convert to Decimal, so zero is refused here.
             If textBox2 = 0 Then

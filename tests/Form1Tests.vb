@@ -91,6 +91,9 @@ Public Class Form1Tests
         Next
         Calculate("1,234.5", "1", "AddRb")
         Assert.Equal("1235.5", Answer)
+        For Each outOfRange In {({"999999999999999", "999999999999999", "MultiplyRb"}), ({"10000000000000000000000000", "0.00001", "DivideRb"}), ({"10", "30", "ExponentRb"})}
+            Assert.Equal({"Error:Answer is out of range"}, Calculate(outOfRange(0), outOfRange(1), outOfRange(2)))
+        Next
     End Sub
 
     <Fact>
@@ -130,10 +133,10 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Calculate_ByZero_ShowsAMessage_ButZeroDividedByZeroIsZero()
+    Public Sub Calculate_ByZero_ShowsAMessage_ButZeroDividedByANumberIsZero()
         Assert.Equal({"Error:Cannot divide by 0"}, Calculate("5", "0", "DivideRb"))
         Assert.Equal("", Answer)
-        Assert.Empty(Calculate("0", "0", "DivideRb"))
+        Assert.Empty(Calculate("0", "5", "DivideRb"))
         Assert.Equal("0", Answer)
         Assert.Equal({"Error:Cannot divide by 0"}, Calculate("5", "0", "ModulusRb"))
         Assert.Equal("", Answer)
