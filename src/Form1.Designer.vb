@@ -36,7 +36,7 @@ Partial Class Form1
         Me.DivideRb = New System.Windows.Forms.RadioButton()
         Me.CalculateBtn = New System.Windows.Forms.Button()
         Me.ClearBtn = New System.Windows.Forms.Button()
-        Me.DawnoftheFinalDay = New System.Windows.Forms.Button()
+        Me.HelpBtn = New System.Windows.Forms.Button()
         Me.VersionID = New System.Windows.Forms.Label()
         CType(Me.userInput1textbox, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.userInput2textbox, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -175,14 +175,14 @@ Partial Class Form1
         Me.ClearBtn.Text = "Clear"
         Me.ClearBtn.UseVisualStyleBackColor = True
         '
-        'DawnoftheFinalDay
+        'HelpBtn
         '
-        Me.DawnoftheFinalDay.Location = New System.Drawing.Point(197, 12)
-        Me.DawnoftheFinalDay.Name = "DawnoftheFinalDay"
-        Me.DawnoftheFinalDay.Size = New System.Drawing.Size(75, 23)
-        Me.DawnoftheFinalDay.TabIndex = 13
-        Me.DawnoftheFinalDay.Text = "Help"
-        Me.DawnoftheFinalDay.UseVisualStyleBackColor = True
+        Me.HelpBtn.Location = New System.Drawing.Point(197, 12)
+        Me.HelpBtn.Name = "HelpBtn"
+        Me.HelpBtn.Size = New System.Drawing.Size(75, 23)
+        Me.HelpBtn.TabIndex = 13
+        Me.HelpBtn.Text = "Help"
+        Me.HelpBtn.UseVisualStyleBackColor = True
         '
         'VersionID
         '
@@ -199,7 +199,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 261)
         Me.Controls.Add(Me.VersionID)
-        Me.Controls.Add(Me.DawnoftheFinalDay)
+        Me.Controls.Add(Me.HelpBtn)
         Me.Controls.Add(Me.ClearBtn)
         Me.Controls.Add(Me.CalculateBtn)
         Me.Controls.Add(Me.DivideRb)
@@ -237,6 +237,6 @@ Partial Class Form1
     Friend WithEvents DivideRb As RadioButton
     Friend WithEvents CalculateBtn As Button
     Friend WithEvents ClearBtn As Button
-    Friend WithEvents DawnoftheFinalDay As Button
+    Friend WithEvents HelpBtn As Button
     Friend WithEvents VersionID As Label
 End Class

@@ -1,11 +1,11 @@
 Public Class Form1
 
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles userInput1textbox.TextChanged
+    Private Sub userInput1textbox_TextChanged(sender As Object, e As EventArgs) Handles userInput1textbox.TextChanged
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles userInput2textbox.TextChanged
+    Private Sub userInput2textbox_TextChanged(sender As Object, e As EventArgs) Handles userInput2textbox.TextChanged
 
     End Sub
 
@@ -171,7 +171,7 @@ Public Class Form1
     ''' <summary>
     ''' Each message box is modal, so the messages appear one after another in this order.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles DawnoftheFinalDay.Click
+    Private Sub HelpBtn_Click(sender As Object, e As EventArgs) Handles HelpBtn.Click
         MessageBox.Show("Welcome to the Convient Help Box")
         MessageBox.Show("Here we will explain how to use the GUI")
         MessageBox.Show("Click on the operation to use it")

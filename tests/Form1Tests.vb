@@ -121,7 +121,7 @@ Public Class Form1Tests
             "When you have all the numbers selected, click the calculate button to receive the answer",
             "you can click the clear button to set all numbers to 0 and deselect all operations",
             "The modulus operation returns the remainder of the quotient of a division problem",
-            "this is the end of the Convenient Help Box"}, ClickAndCloseMessages("DawnoftheFinalDay"))
+            "this is the end of the Convenient Help Box"}, ClickAndCloseMessages("HelpBtn"))
     End Sub
 
     <Fact>
