@@ -27,30 +27,30 @@ Public Class Form1
 
         ' Double.Parse by default accepts the thousands separators the number boxes show, read
         ' with the current culture.
-        Dim textBox1 As Double = Double.Parse(userInput1textbox.Text)
-        Dim textBox2 As Double = Double.Parse(userInput2textbox.Text)
+        Dim number1 As Double = Double.Parse(userInput1textbox.Text)
+        Dim number2 As Double = Double.Parse(userInput2textbox.Text)
 
 
         If AddRb.Checked = True Then
-            Dim addAnswer As Decimal = textBox1 + textBox2
+            Dim addAnswer As Decimal = number1 + number2
             Dim AddString As String = addAnswer.ToString()
             AnswerLbl.Text = AddString
         ElseIf SubtractRb.Checked = True Then
-            Dim subtractAnswer As Decimal = textBox1 - textBox2
+            Dim subtractAnswer As Decimal = number1 - number2
             Dim subtractString As String = subtractAnswer.ToString()
             AnswerLbl.Text = subtractString
         ElseIf DivideRb.Checked = True Then
             ' Zero divided by any other number is 0; 0 ÷ 0 falls through to the divide-by-zero error.
-            If textBox1 = 0 AndAlso textBox2 <> 0 Then
+            If number1 = 0 AndAlso number2 <> 0 Then
                 Dim divideAnswer As Decimal
                 Dim divideString As String = divideAnswer.ToString()
                 AnswerLbl.Text = divideString
-            ElseIf textBox2 = 0 Then
+            ElseIf number2 = 0 Then
                 MessageBox.Show("Error:Cannot divide by 0")
                 Return
             Else
                 Try
-                    Dim divideAnswer As Decimal = textBox1 / textBox2
+                    Dim divideAnswer As Decimal = number1 / number2
                     Dim divideString As String = divideAnswer.ToString()
                     AnswerLbl.Text = divideString
                 Catch ex As OverflowException
@@ -59,7 +59,7 @@ Public Class Form1
             End If
         ElseIf MultiplyRb.Checked = True Then
             Try
-                Dim multiplyAnswer As Decimal = textBox1 * textBox2
+                Dim multiplyAnswer As Decimal = number1 * number2
                 Dim multiplyString As String = multiplyAnswer.ToString()
                 AnswerLbl.Text = multiplyString
             Catch ex As OverflowException
@@ -70,7 +70,7 @@ Public Class Form1
             ' with a fractional power), raises OverflowException on the conversion to Decimal, which
             ' is reported as out of range.
             Try
-                Dim exponentAnswer As Decimal = Math.Pow(textBox1, textBox2)
+                Dim exponentAnswer As Decimal = Math.Pow(number1, number2)
                 Dim exponentString As String = exponentAnswer.ToString()
                 AnswerLbl.Text = exponentString
             Catch ex As OverflowException
@@ -78,12 +78,12 @@ Public Class Form1
             End Try
         ElseIf ModulusRb.Checked = True Then
             ' Double Mod 0 gives NaN, which cannot convert to Decimal, so zero is refused here.
-            If textBox2 = 0 Then
+            If number2 = 0 Then
                 MessageBox.Show("Error:Cannot divide by 0")
                 Return
             End If
             ' The sign follows the dividend: -7 Mod 3 is -1, 7 Mod -3 is 1.
-            Dim modulusAnswer As Decimal = textBox1 Mod textBox2
+            Dim modulusAnswer As Decimal = number1 Mod number2
             Dim modulusString As String = modulusAnswer.ToString()
             AnswerLbl.Text = modulusString
         End If
