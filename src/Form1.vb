@@ -33,26 +33,22 @@ Public Class Form1
 
         If AddRb.Checked = True Then
             Dim addAnswer As Decimal = number1 + number2
-            Dim AddString As String = addAnswer.ToString()
-            AnswerLbl.Text = AddString
+            AnswerLbl.Text = addAnswer.ToString()
         ElseIf SubtractRb.Checked = True Then
             Dim subtractAnswer As Decimal = number1 - number2
-            Dim subtractString As String = subtractAnswer.ToString()
-            AnswerLbl.Text = subtractString
+            AnswerLbl.Text = subtractAnswer.ToString()
         ElseIf DivideRb.Checked = True Then
             ' Zero divided by any other number is 0; 0 ÷ 0 falls through to the divide-by-zero error.
             If number1 = 0 AndAlso number2 <> 0 Then
                 Dim divideAnswer As Decimal
-                Dim divideString As String = divideAnswer.ToString()
-                AnswerLbl.Text = divideString
+                AnswerLbl.Text = divideAnswer.ToString()
             ElseIf number2 = 0 Then
                 MessageBox.Show("Error:Cannot divide by 0")
                 Return
             Else
                 Try
                     Dim divideAnswer As Decimal = number1 / number2
-                    Dim divideString As String = divideAnswer.ToString()
-                    AnswerLbl.Text = divideString
+                    AnswerLbl.Text = divideAnswer.ToString()
                 Catch ex As OverflowException
                     MessageBox.Show("Error:Answer is out of range")
                 End Try
@@ -60,8 +56,7 @@ Public Class Form1
         ElseIf MultiplyRb.Checked = True Then
             Try
                 Dim multiplyAnswer As Decimal = number1 * number2
-                Dim multiplyString As String = multiplyAnswer.ToString()
-                AnswerLbl.Text = multiplyString
+                AnswerLbl.Text = multiplyAnswer.ToString()
             Catch ex As OverflowException
                 MessageBox.Show("Error:Answer is out of range")
             End Try
@@ -71,8 +66,7 @@ Public Class Form1
             ' is reported as out of range.
             Try
                 Dim exponentAnswer As Decimal = Math.Pow(number1, number2)
-                Dim exponentString As String = exponentAnswer.ToString()
-                AnswerLbl.Text = exponentString
+                AnswerLbl.Text = exponentAnswer.ToString()
             Catch ex As OverflowException
                 MessageBox.Show("Error:Answer is out of range")
             End Try
@@ -84,8 +78,7 @@ Public Class Form1
             End If
             ' The sign follows the dividend: -7 Mod 3 is -1, 7 Mod -3 is 1.
             Dim modulusAnswer As Decimal = number1 Mod number2
-            Dim modulusString As String = modulusAnswer.ToString()
-            AnswerLbl.Text = modulusString
+            AnswerLbl.Text = modulusAnswer.ToString()
         End If
 
 
@@ -133,38 +126,32 @@ Public Class Form1
     ''' the operation.
     ''' </summary>
     Private Sub AddRb_CheckedChanged(sender As Object, e As EventArgs) Handles AddRb.CheckedChanged
-        Dim symbolPlus As String = "+"
-        symbolLbl.Text = symbolPlus
+        symbolLbl.Text = "+"
         AnswerLbl.Text = ""
     End Sub
 
     Private Sub SubtractRb_CheckedChanged(sender As Object, e As EventArgs) Handles SubtractRb.CheckedChanged
-        Dim symbolMinus As String = "-"
-        symbolLbl.Text = symbolMinus
+        symbolLbl.Text = "-"
         AnswerLbl.Text = ""
     End Sub
 
     Private Sub MultiplyRb_CheckedChanged(sender As Object, e As EventArgs) Handles MultiplyRb.CheckedChanged
-        Dim symbolMultiply As String = "•"
-        symbolLbl.Text = symbolMultiply
+        symbolLbl.Text = "•"
         AnswerLbl.Text = ""
     End Sub
 
     Private Sub DivideRb_CheckedChanged(sender As Object, e As EventArgs) Handles DivideRb.CheckedChanged
-        Dim symbolDivide As String = "÷"
-        symbolLbl.Text = symbolDivide
+        symbolLbl.Text = "÷"
         AnswerLbl.Text = ""
     End Sub
 
     Private Sub ExponentRb_CheckedChanged(sender As Object, e As EventArgs) Handles ExponentRb.CheckedChanged
-        Dim symbolExponent As String = "xⁿ"
-        symbolLbl.Text = symbolExponent
+        symbolLbl.Text = "xⁿ"
         AnswerLbl.Text = ""
     End Sub
 
     Private Sub ModulusRb_CheckedChanged(sender As Object, e As EventArgs) Handles ModulusRb.CheckedChanged
-        Dim symbolModulus As String = "%"
-        symbolLbl.Text = symbolModulus
+        symbolLbl.Text = "%"
         AnswerLbl.Text = ""
     End Sub
 
